@@ -1,0 +1,9 @@
+Imports System.Web.Services
+Imports System.Web.Services.Protocols
+Imports System.Xml.Serialization
+
+
+Partial Public Class TelvinoInterface
+    Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
+    
+End Class
