@@ -11,7 +11,7 @@ Partial Public Class TelvinoInterface
     ''' This returns at once; the outcome reaches the caller only through the
     ''' UpdateDcsTokenCompleted event. expDate is a Date value, so it is always sent.
     ''' </summary>
-    Public Sub UpdateDcsTokenAsync(ByVal iGroupId As Integer, ByVal iLevelId As Integer, ByVal iNumTokens As Integer, ByVal expDate As Date, ByVal userState As Object)
+    Public Overloads Sub UpdateDcsTokenAsync(ByVal iGroupId As Integer, ByVal iLevelId As Integer, ByVal iNumTokens As Integer, ByVal expDate As Date, ByVal userState As Object)
         ' The callback delegate is created on first use and reused for every later call.
         ' InvokeAsync needs it to route the finished call back to
         ' OnUpdateDcsTokenOperationCompleted.
