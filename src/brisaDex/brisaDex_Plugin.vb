@@ -499,6 +499,7 @@ Finish:
                         If (Not DateTime.TryParseExact(tmpDateTime, strDateFormat, CultureInfo.InvariantCulture, DateTimeStyles.None, FileReadTime)) Then
                             If (Not DateTime.TryParse(tmpDateTime, CultureInfo.InvariantCulture, DateTimeStyles.None, FileReadTime)) Then
                                 AddStatusLog("ERROR:DateTime format not recognized. " & tmpDateTime & "     Defaulting to the File DateTime: " & LastWriteDate, LogFile, 0)
+                                FileReadTime = System.IO.File.GetLastWriteTime(_strOrigFileName)
                             End If
                         End If
                         strSampleID = FIELD(0)
@@ -730,7 +731,6 @@ Finish:
             End Using
 
             If sample < 0 Then
-                sample += 1
                 Throw New Exception("No samples found")
             End If
 
