@@ -50,7 +50,7 @@ Public Module TelvinoService
                 reply = <GetBatchIDByNameResponse xmlns="http://tempuri.org/"><GetBatchIDByNameResult><%= If(batch Is Nothing, "-1", batch(0)) %></GetBatchIDByNameResult></GetBatchIDByNameResponse>
             Catch ex As Exception
                 status = 500
-                reply = <soap:Fault xmlns:soap="http://schemas.xmlsoap.org/soap/envelope/"><faultcode>soap:Client</faultcode><faultstring><%= ex.Message %></faultstring></soap:Fault>
+                reply = <soap:Fault xmlns:soap="http://schemas.xmlsoap.org/soap/envelope/"><faultcode>soap:Client</faultcode><faultstring><%= ex.Message %></faultstring><detail/></soap:Fault>
             End Try
             Dim body As Byte() = Text.Encoding.UTF8.GetBytes(<?xml version="1.0" encoding="utf-8"?><soap:Envelope xmlns:soap="http://schemas.xmlsoap.org/soap/envelope/"><soap:Body><%= reply %></soap:Body></soap:Envelope>.ToString())
             context.Response.StatusCode = status
