@@ -9,7 +9,7 @@ Namespace dgBASE_TRANS
         ''' <summary>
         ''' The expected nominals of the data set; one element holding Nothing when there are none.
         ''' </summary>
-        Public _ValidMeasArray() As Dcs_DataPullSessionInfo.MEASTYPE = {Nothing}
+        Public _ValidMeasArray() As Dcs_DataPullSessionInfo.MEASTYPE
         Public _Sessionid As Long
         Public _ValidationRule_ID As Integer
 
