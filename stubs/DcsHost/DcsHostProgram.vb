@@ -68,8 +68,9 @@ Public Module DcsHostProgram
             For Each row As String In File.ReadLines(table)
                 Dim f() As String = row.Split(New Char() {","c}, 11)
                 If f(0) <> dataSetId.ToString() OrElse f(1) <> "Nominal" Then Continue For
-                If f(2) & f(3) <> lastSample Then nominals.Clear()
-                lastSample = f(2) & f(3)
+                Dim sample As String = f(2) & "," & f(3)
+                If sample <> lastSample Then nominals.Clear()
+                lastSample = sample
                 nominals.Add(New Dcs_DataPullSessionInfo.MEASTYPE With {.MeasName = f(4), .MeasDir = f(5),
                     .nom = Double.Parse(f(6), CultureInfo.InvariantCulture), .ldl = Double.Parse(f(7), CultureInfo.InvariantCulture), .udl = Double.Parse(f(8), CultureInfo.InvariantCulture)})
             Next

@@ -45,7 +45,7 @@ Namespace dgBASE_TRANS
                 AddStatusLog("   sample " & SampleID & " is already stored", LogFile, 0)
                 Return 0
             End If
-            Dim rows As List(Of String) = FeatureRows(ValidMeas, SampleID, SampleTime, Header)
+            Dim rows As List(Of String) = FeatureRows(key, ValidMeas, Header)
             File.AppendAllLines(ConnString, rows)
             Return rows.Count
         End Function
@@ -54,15 +54,14 @@ Namespace dgBASE_TRANS
         ''' Appends one sample's features, as table rows, to OutFile.
         ''' </summary>
         Public Sub ExportData_DB2CSV(ByRef SampleArray() As Dcs_DataPullSession_ChildInfo, ByVal ValidMeas() As Dcs_DataPullSessionInfo.MEASTYPE, ByVal SampleID As String, ByVal SampleTime As Date, ByVal Header As PluginCommon.HeadRecType, ByVal LogFile As String, ByVal OrigFileName As String, ByVal OutFile As String)
-            File.AppendAllLines(OutFile, FeatureRows(ValidMeas, SampleID, SampleTime, Header))
+            File.AppendAllLines(OutFile, FeatureRows(SampleKey(SampleID, SampleTime, Header), ValidMeas, Header))
         End Sub
 
         Private Shared Function SampleKey(ByVal SampleID As String, ByVal SampleTime As Date, ByVal Header As PluginCommon.HeadRecType) As String
             Return String.Join(",", Header.defDATASET_ID, If(Header.IsNominal = 1, "Nominal", "Actual"), SampleID, SampleTime.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture)) & ","
         End Function
 
-        Private Shared Function FeatureRows(ByVal ValidMeas() As Dcs_DataPullSessionInfo.MEASTYPE, ByVal SampleID As String, ByVal SampleTime As Date, ByVal Header As PluginCommon.HeadRecType) As List(Of String)
-            Dim key As String = SampleKey(SampleID, SampleTime, Header)
+        Private Shared Function FeatureRows(ByVal key As String, ByVal ValidMeas() As Dcs_DataPullSessionInfo.MEASTYPE, ByVal Header As PluginCommon.HeadRecType) As List(Of String)
             Return ValidMeas.Select(Function(m) key & String.Format(CultureInfo.InvariantCulture, "{0},{1},{2},{3},{4},{5},{6}", m.MeasName, m.MeasDir, m.nom, m.ldl, m.udl, m.actl, Header.defPath)).ToList()
         End Function
     End Class
