@@ -244,20 +244,20 @@ Finish:
         newHeader.defDATASET_ID = defHeader.defDATASET_ID
         newHeader.defDEVICE_ID = defHeader.defDEVICE_ID
         newHeader.IsNominal = defHeader.IsNominal
-        Dim tmpBATCHIDStr As Integer = -1
+        Dim tmpPathBatchID As Integer = -1
         ' Assigned before defPath is parsed, so tmpBatchID starts at -1 whatever the path holds.
-        Dim tmpBatchID As Long = tmpBATCHIDStr
+        Dim tmpBatchID As Long = tmpPathBatchID
         Dim tmpPath As String = newHeader.defPath
-        ' Example: defPath "D:\out;BATCHID:12" gives tmpBATCHIDStr = 12 and tmpPath ";D:\out",
+        ' Example: defPath "D:\out;BATCHID:12" gives tmpPathBatchID = 12 and tmpPath ";D:\out",
         ' because every kept part is re-joined with a leading ";". If the text after BATCHID: is
-        ' not an integer, TryParse sets tmpBATCHIDStr to 0.
+        ' not an integer, TryParse sets tmpPathBatchID to 0.
         If newHeader.defPath.Contains(";BATCHID:") Then
             tmpPath = ""
             Dim FIELDS() As String = newHeader.defPath.Split(New Char() {";"})
             For Each ItemField As String In FIELDS
                 If ItemField.Contains("BATCHID:") = True Then
                     Dim temp As String = ItemField.Substring("BATCHID:".Length)
-                    Integer.TryParse(temp, tmpBATCHIDStr)
+                    Integer.TryParse(temp, tmpPathBatchID)
                 Else
                     tmpPath = tmpPath & ";" & ItemField
                 End If
@@ -520,7 +520,7 @@ Finish:
                                         ' tmpBatchID is not reset per sample, so an id found for
                                         ' one row is kept for following rows whose batch cell is
                                         ' empty.
-                                        tmpBatchID = tmpBATCHIDStr
+                                        tmpBatchID = tmpPathBatchID
 
                                         Try
 
@@ -564,10 +564,10 @@ Finish:
                         ' original path is put back if there was one. Otherwise the looked-up id
                         ' is appended.
                         If tmpBatchID = -1 Then
-                            If tmpBATCHIDStr = -1 Then
+                            If tmpPathBatchID = -1 Then
                                 newHeader.defPath = tmpPath
                             Else
-                                newHeader.defPath = tmpPath & ";BATCHID:" & tmpBATCHIDStr
+                                newHeader.defPath = tmpPath & ";BATCHID:" & tmpPathBatchID
                             End If
 
                         Else
